@@ -1,0 +1,3 @@
+Public Class WorkBench
+
+End Class

@@ -1,0 +1,3 @@
+Public Class gatepass
+
+End Class

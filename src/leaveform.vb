@@ -1,0 +1,3 @@
+Public Class leaveform
+
+End Class
