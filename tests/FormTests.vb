@@ -114,13 +114,14 @@ Public Class FormTests
 
     <Fact>
     Sub PrincipalClockShowsTheTimeOfDay()
-        Dim form = My.Forms.principal
+        Dim form As New principal()
         form.Show()
         Dim until = Now.AddSeconds(5)
         While form.Label5.Text = "TIME" AndAlso Now < until
             Application.DoEvents()
         End While
         Assert.InRange((Now.TimeOfDay - Date.Parse(form.Label5.Text).TimeOfDay).TotalSeconds, 0, 2)
+        form.Close()
     End Sub
 
     ' Runs the program's start with these arguments and returns the class of the form that came up.
