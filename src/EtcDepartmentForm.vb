@@ -12,7 +12,7 @@ Public Class EtcDepartmentForm
             WorkBench.ShowDialog()
 
         ElseIf ComboBox1.Text = "Second Year" And ComboBox2.Text = "Subjectwise Record" Then
-            WorkBench.WebBrowser1.Navigate("https://docs.google.com/spreadsheets/d/SECOND_YEAR_SHEET_ID/pubhtml")
+            WorkBench.WebBrowser1.Navigate("https://docs.google.com/spreadsheets/d/SECOND_YEAR_SHEET_ID/pubhtml?gid=1202433353&single=true")
             WorkBench.ShowDialog()
 
         ElseIf ComboBox1.Text = "Second Year" And ComboBox2.Text = "Subjectwise Record (PDF)" Then

@@ -49,7 +49,7 @@ Public Class civil
             WorkBench.WebBrowser1.Navigate("https://docs.google.com/spreadsheets/d/FINAL_YEAR_SHEET_ID/pub?gid=617932678&single=true&output=pdf")
             WorkBench.ShowDialog()
         Else
-            ' Reached when either box is empty or holds text outside the nine pairs.
+            ' Reached when either box is empty or holds text outside the twelve pairs.
             MsgBox("Please Select Documentation Or Year")
         End If
     End Sub

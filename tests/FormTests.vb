@@ -42,9 +42,11 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Sub EtcDocumentationOpensTheAttendanceForm()
+    Sub EtcDocumentationOpensTheAttendanceFormAndTheSubjectwiseTab()
         Dim form = My.Forms.EtcDepartmentForm
         CheckDocumentation(form.ComboBox1, form.ComboBox2, form.Button1, "Second Year", "Fill Attendance", "https://docs.google.com/forms/d/SECOND_YEAR_FORM_ID/viewform")
+        form.ComboBox2.Text = "Subjectwise Record"
+        Assert.Equal("WorkBench " & Sheets & "SECOND_YEAR_SHEET_ID/pubhtml?gid=1202433353&single=true", Press(form.Button1))
     End Sub
 
     <Fact>
