@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class DepartmentForm
 
-    Private Sub Form3_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub DepartmentForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

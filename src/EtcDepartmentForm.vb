@@ -94,7 +94,7 @@ Public Class EtcDepartmentForm
         End If
     End Sub
 
-    Private Sub Form2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub EtcDepartmentForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 End Class
