@@ -1,6 +1,6 @@
 Public Class EtcDepartmentForm
 
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
 
         ' Each branch compares the combo text exactly, so every string here must match an item
         ' added in the designer. Renaming an item there without changing it here sends that choice
@@ -63,7 +63,7 @@ Public Class EtcDepartmentForm
     End Sub
 
 
-    Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         ' This uses the same exact-text matching as the documentation button, so an item added to
         ' ComboBox3 needs its own branch here.
         If ComboBox3.Text = "Notification" Then
